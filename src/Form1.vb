@@ -195,7 +195,7 @@ Public Class Form1
             AddHandler wc.DownloadProgressChanged, AddressOf DownloadProgressChangedSL
             AddHandler wc.DownloadFileCompleted, AddressOf DownloadFileCompletedSL
 
-            wc.DownloadFileAsync(New System.Uri("https://files.example/s/tuiter/Tuiter.zip"), Path)
+            wc.DownloadFileAsync(New System.Uri(System.Configuration.ConfigurationManager.AppSettings("DownloadUrl")), Path)
 
         End If
     End Sub
