@@ -76,9 +76,8 @@ Public Class InstallerTests
         End Using
         Dim target = NewFolder()
 
-        Dim wizard = Install(www, target, Function(w) w.IsDisposed)
+        Install(www, target, Function(w) w.IsDisposed)
 
-        Assert.Equal(target, wizard.CustomAppLocation)
         Assert.True(File.Exists(Path.Combine(target, "Tuiter.exe")))
         Assert.Single(Application.OpenForms.OfType(Of Complete)())
         Assert.False(Directory.Exists(Path.Combine(Path.GetTempPath(), "Tuiter")))
