@@ -6,6 +6,7 @@ Public Class InstallerTests
     Implements IDisposable
 
     Private ReadOnly Here As String = AppDomain.CurrentDomain.BaseDirectory
+    Private Shared ReadOnly Port As Integer = New Uri(ConfigurationManager.AppSettings("DownloadUrl")).Port
 
     <Fact>
     Public Sub StartsOnTheWelcomeStepWithTheVersion()
@@ -119,8 +120,7 @@ Public Class InstallerTests
 
     ' Walks the wizard to its install step with the stand-in server serving www, and pumps events until done(wizard).
     Private Function Install(www As String, target As String, done As Func(Of Form1, Boolean)) As Form1
-        Dim server = Process.Start("bash", String.Format("""{0}"" {1} ""{2}""", Path.Combine(Here, "server.sh"),
-                                                         New Uri(ConfigurationManager.AppSettings("DownloadUrl")).Port, www))
+        Dim server = Process.Start("bash", String.Format("""{0}"" {1} ""{2}""", Path.Combine(Here, "server.sh"), Port, www))
         Try
             WaitFor(AddressOf Listening, 30)
             Dim wizard = My.Forms.Form1
@@ -140,7 +140,7 @@ Public Class InstallerTests
 
     Private Shared Function Listening() As Boolean
         Try
-            Using client As New Net.Sockets.TcpClient("127.0.0.1", New Uri(ConfigurationManager.AppSettings("DownloadUrl")).Port)
+            Using client As New Net.Sockets.TcpClient("127.0.0.1", Port)
             End Using
             Return True
         Catch ex As Net.Sockets.SocketException
