@@ -244,7 +244,13 @@ Public Class Form1
         InstallationStatus.Text = "Baixando arquivos de instalação..."
     End Sub
 
-    Sub DownloadFileCompletedSL(ByVal sender As Object, ByVal e As System.EventArgs)
+    Sub DownloadFileCompletedSL(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Error IsNot Nothing Or e.Cancelled Then
+            AppProgressBar.Visible = False
+            InstallationStatus.Visible = False
+            AppSizeLabel.Visible = False
+            Exit Sub
+        End If
         AppProgressBar.Value = "0"
         AppProgressBar.Visible = False
         AppSizeLabel.Text = ""
@@ -288,7 +294,7 @@ Public Class Form1
                 Try
                     System.IO.Compression.ZipFile.ExtractToDirectory(TempFile, DirectoryToInstall.Text)
                 Catch ex As Exception
-
+                    Timer2.Stop()
                     AppProgressBar.Visible = False
                     InstallationStatus.Visible = False
                     AppSizeLabel.Visible = False

@@ -67,6 +67,20 @@ Public Class InstallerTests
         wizard.CancelButton.PerformClick()
         Assert.True(wizard.IsDisposed)
         Assert.Single(Application.OpenForms.OfType(Of Incomplete)())
+
+        ' Cancelled while the download waits on a server that never answers, the install must not go on.
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, Port)
+        silent.Start()
+        Try
+            wizard = Walk(NewFolder())
+            Answer(DialogResult.Yes)
+            wizard.CancelButton.PerformClick()
+            Threading.Thread.Sleep(1000)
+            Application.DoEvents()
+            Assert.False(wizard.Timer1.Enabled)
+        Finally
+            silent.Stop()
+        End Try
     End Sub
 
     <Fact>
@@ -85,11 +99,17 @@ Public Class InstallerTests
     End Sub
 
     <Fact>
-    Public Sub AMissingPackageHidesTheProgress()
-        Dim wizard = Install(NewFolder(), NewFolder(), Function(w) w.InstallationPanel.Visible AndAlso Not w.InstallationStatus.Visible)
-
+    Public Sub AFailedDownloadOrUnpackHidesTheProgressAndStops()
+        ' A missing package stops the install at once, before the 5 s wait that leads to the unpack.
+        Dim wizard = Install(NewFolder(), NewFolder(), AddressOf Failed, 3)
         Assert.False(wizard.AppProgressBar.Visible)
         Assert.False(wizard.AppSizeLabel.Visible)
+        My.Forms.Form1 = Nothing
+
+        Dim www = NewFolder()
+        File.WriteAllText(Path.Combine(www, "Tuiter.zip"), "not a zip")
+        wizard = Install(www, NewFolder(), AddressOf Failed)
+        Assert.False(wizard.Timer2.Enabled)
     End Sub
 
     <Fact>
@@ -119,23 +139,34 @@ Public Class InstallerTests
     End Sub
 
     ' Walks the wizard to its install step with the stand-in server serving www, and pumps events until done(wizard).
-    Private Function Install(www As String, target As String, done As Func(Of Form1, Boolean)) As Form1
+    Private Function Install(www As String, target As String, done As Func(Of Form1, Boolean), Optional seconds As Integer = 60) As Form1
         Dim server = Process.Start("bash", String.Format("""{0}"" {1} ""{2}""", Path.Combine(Here, "server.sh"), Port, www))
         Try
             WaitFor(AddressOf Listening, 30)
-            Dim wizard = My.Forms.Form1
-            wizard.Show()
-            wizard.ForwardButton.PerformClick()
-            wizard.LicenseCheckBox.CheckState = CheckState.Checked
-            wizard.ForwardButton.PerformClick()
-            wizard.DirectoryToInstall.Text = target
-            wizard.ForwardButton.PerformClick()
-            wizard.ForwardButton.PerformClick()
-            WaitFor(Function() done(wizard), 60)
+            Dim wizard = Walk(target)
+            WaitFor(Function() done(wizard), seconds)
             Return wizard
         Finally
             server.Kill()
+            server.WaitForExit()
         End Try
+    End Function
+
+    ' Walks the wizard through its steps to the install step, which starts the download.
+    Private Shared Function Walk(target As String) As Form1
+        Dim wizard = My.Forms.Form1
+        wizard.Show()
+        wizard.ForwardButton.PerformClick()
+        wizard.LicenseCheckBox.CheckState = CheckState.Checked
+        wizard.ForwardButton.PerformClick()
+        wizard.DirectoryToInstall.Text = target
+        wizard.ForwardButton.PerformClick()
+        wizard.ForwardButton.PerformClick()
+        Return wizard
+    End Function
+
+    Private Shared Function Failed(wizard As Form1) As Boolean
+        Return wizard.InstallationPanel.Visible AndAlso Not wizard.InstallationStatus.Visible
     End Function
 
     Private Shared Function Listening() As Boolean
