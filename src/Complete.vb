@@ -26,7 +26,6 @@ Public Class Complete
             If Me.CreateShortCutCheckBox.Checked = True Then
                 Dim objShell, objShortCutDir, objShortCutFile
                 objShell = CreateObject("WScript.Shell")
-                objShell = CreateObject("WScript.Shell")
                 objShortCutDir = objShell.SpecialFolders("Desktop")
                 objShortCutFile = objShell.CreateShortcut(objShortCutDir & "\Tuiter.lnk")
                 ' Environment variables in the location, such as %ProgramFiles%, are expanded
