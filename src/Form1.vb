@@ -7,16 +7,14 @@ Public Class Form1
     Public AppLocation As String = My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\Garnemex\Tuiter"
     Dim TempFolder As String = My.Computer.FileSystem.SpecialDirectories.Temp + "\Tuiter\"
     Dim TempFile As String = TempFolder + "\Tuiter.rar"
-    Dim Path As String
     Dim TargetDT As Integer
     Public Fail As Integer = 0
     Private wc As New WebClient
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim COMPONENTS As Control() = New Control() {WelcomePanel, NavigationPanel, InstallationPanel,
-                                            LicenseAgreementPanel, LocationPanel, SerialNumberPanel}
-        Me.Controls.AddRange(COMPONENTS)
+        Me.Controls.AddRange(New Control() {WelcomePanel, NavigationPanel, InstallationPanel,
+                                            LicenseAgreementPanel, LocationPanel, SerialNumberPanel})
 
         WelcomePanel.BackColor = Color.Transparent
         NavigationPanel.BackColor = Color.Transparent
@@ -189,13 +187,12 @@ Public Class Form1
             AppProgressBar.Style = ProgressBarStyle.Marquee
             AppProgressBar.Visible = True
             AppSizeLabel.Text = "Preparando arquivos de download..."
-            Path = TempFile
             AppSizeLabel.Visible = True
 
             AddHandler wc.DownloadProgressChanged, AddressOf DownloadProgressChangedSL
             AddHandler wc.DownloadFileCompleted, AddressOf DownloadFileCompletedSL
 
-            wc.DownloadFileAsync(New System.Uri(System.Configuration.ConfigurationManager.AppSettings("DownloadUrl")), Path)
+            wc.DownloadFileAsync(New System.Uri(System.Configuration.ConfigurationManager.AppSettings("DownloadUrl")), TempFile)
 
         End If
     End Sub
@@ -234,13 +231,10 @@ Public Class Form1
 
     Sub DownloadProgressChangedSL(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
         AppProgressBar.Style = ProgressBarStyle.Continuous
-        Dim BytesRec As Long = e.BytesReceived
-        Dim TotalBites As Long = e.TotalBytesToReceive
-
-        Dim forTotal = String.Format("{0} MB", (TotalBites / 1024 / 1024).ToString("0.00"))
+        Dim forTotal = String.Format("{0} MB", (e.TotalBytesToReceive / 1024 / 1024).ToString("0.00"))
 
         AppProgressBar.Value = e.ProgressPercentage
-        AppSizeLabel.Text = "Baixando: " & String.Format("{0} MB", (BytesRec / 1024 / 1024).ToString("0.00")) & " / " & forTotal & " (" & e.ProgressPercentage & "%)"
+        AppSizeLabel.Text = "Baixando: " & String.Format("{0} MB", (e.BytesReceived / 1024 / 1024).ToString("0.00")) & " / " & forTotal & " (" & e.ProgressPercentage & "%)"
         InstallationStatus.Text = "Baixando arquivos de instalação..."
     End Sub
 
@@ -251,7 +245,7 @@ Public Class Form1
             AppSizeLabel.Visible = False
             Exit Sub
         End If
-        AppProgressBar.Value = "0"
+        AppProgressBar.Value = 0
         AppProgressBar.Visible = False
         AppSizeLabel.Text = ""
 
