@@ -6,7 +6,7 @@ Public Class Form1
     Public CustomAppLocation As String
     Public AppLocation As String = My.Computer.FileSystem.SpecialDirectories.ProgramFiles + "\Garnemex\Tuiter"
     Dim TempFolder As String = My.Computer.FileSystem.SpecialDirectories.Temp + "\Tuiter\"
-    Dim TempFile As String = TempFolder + "\Tuiter.rar"
+    Dim TempFile As String = TempFolder + "\Tuiter.zip"
     Dim TargetDT As Integer
     Public Fail As Integer = 0
     Private wc As New WebClient
